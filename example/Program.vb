@@ -53,6 +53,8 @@ Public Class MainForm
     End Sub
 
     Private Sub btnAbrir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAbrir.Click
-        dashboard.PerformDashboard(CInt(Val(txtId.Text)), 0)
+        Dim id As Integer
+        Integer.TryParse(txtId.Text, id)
+        dashboard.PerformDashboard(id, 0)
     End Sub
 End Class
