@@ -37,382 +37,382 @@ Friend NotInheritable Class ImageResources2
         resourceCulture = value
     End Sub
     
-    Friend Shared Function GetImage01() As System.Drawing.Bitmap
+    Friend Shared Function Get1458727492083() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("1458727492083", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage02() As System.Drawing.Bitmap
+    Friend Shared Function Get1458727534190() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("1458727534190", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage03() As System.Drawing.Bitmap
+    Friend Shared Function GetActivar() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Activar", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage04() As System.Drawing.Bitmap
+    Friend Shared Function GetAdd_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Add_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage05() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminClientes_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminClientes_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage06() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminClientes_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminClientes_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage07() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminEmpresas_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminEmpresas_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage08() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminEmpresas_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminEmpresas_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage09() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminUsuarios_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminUsuarios_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage10() As System.Drawing.Bitmap
+    Friend Shared Function GetAdminUsuarios_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AdminUsuarios_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage11() As System.Drawing.Bitmap
+    Friend Shared Function GetAgregarSeccion_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AgregarSeccion_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage12() As System.Drawing.Bitmap
+    Friend Shared Function GetAgregarSeccionComando_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AgregarSeccionComando_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage13() As System.Drawing.Bitmap
+    Friend Shared Function GetAgregarTemplate_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AgregarTemplate_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage14() As System.Drawing.Bitmap
+    Friend Shared Function GetAgregarVidrio_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AgregarVidrio_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage15() As System.Drawing.Bitmap
+    Friend Shared Function GetAgregarVidrioComando_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("AgregarVidrioComando_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage16() As System.Drawing.Bitmap
+    Friend Shared Function GetArbol_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Arbol_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage17() As System.Drawing.Bitmap
+    Friend Shared Function GetArbol_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Arbol_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage18() As System.Drawing.Bitmap
+    Friend Shared Function GetBasculante() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Basculante", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage19() As System.Drawing.Bitmap
+    Friend Shared Function GetBD_LOGO_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("BD_LOGO_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage20() As System.Drawing.Bitmap
+    Friend Shared Function GetBD_LOGO_32x321() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("BD_LOGO_32x321", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage21() As System.Drawing.Bitmap
+    Friend Shared Function GetCancel_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Cancel_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage22() As System.Drawing.Bitmap
+    Friend Shared Function GetCheck_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Check_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage23() As System.Drawing.Bitmap
+    Friend Shared Function GetClear_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Clear_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage24() As System.Drawing.Bitmap
+    Friend Shared Function GetClientes_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Clientes_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage25() As System.Drawing.Bitmap
+    Friend Shared Function GetClientes_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Clientes_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage26() As System.Drawing.Bitmap
+    Friend Shared Function GetConfig_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Config_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage27() As System.Drawing.Bitmap
+    Friend Shared Function GetConfig_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Config_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage28() As System.Drawing.Bitmap
+    Friend Shared Function GetCorredera() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Corredera", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage29() As System.Drawing.Bitmap
+    Friend Shared Function GetCreate_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Create_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage30() As System.Drawing.Bitmap
+    Friend Shared Function GetCrearOferta_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("CrearOferta_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage31() As System.Drawing.Bitmap
+    Friend Shared Function GetCrearOferta_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("CrearOferta_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage32() As System.Drawing.Bitmap
+    Friend Shared Function GetCristal_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Cristal_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage33() As System.Drawing.Bitmap
+    Friend Shared Function GetCristal_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Cristal_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage34() As System.Drawing.Bitmap
+    Friend Shared Function GetCristales_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Cristales_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage35() As System.Drawing.Bitmap
+    Friend Shared Function GetCristales_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Cristales_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage36() As System.Drawing.Bitmap
+    Friend Shared Function GetDatabase_Add_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Database_Add_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage37() As System.Drawing.Bitmap
+    Friend Shared Function GetDatabase_Check_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Database_Check_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage38() As System.Drawing.Bitmap
+    Friend Shared Function GetDatabase_Configuration_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Database_Configuration_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage39() As System.Drawing.Bitmap
+    Friend Shared Function GetDatabase_Go_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Database_Go_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage40() As System.Drawing.Bitmap
+    Friend Shared Function GetDepartamentos_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Departamentos_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage41() As System.Drawing.Bitmap
+    Friend Shared Function GetDepartamentos_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Departamentos_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage42() As System.Drawing.Bitmap
+    Friend Shared Function GetDesactivar() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Desactivar", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage43() As System.Drawing.Bitmap
+    Friend Shared Function GetDownload_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Download_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage44() As System.Drawing.Bitmap
+    Friend Shared Function GetEdit_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Edit_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage45() As System.Drawing.Bitmap
+    Friend Shared Function GetEdit_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Edit_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage46() As System.Drawing.Bitmap
+    Friend Shared Function GetEliminar_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Eliminar_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage47() As System.Drawing.Bitmap
+    Friend Shared Function GetEmail_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Email_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage48() As System.Drawing.Bitmap
+    Friend Shared Function GetEmpresas_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Empresas_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage49() As System.Drawing.Bitmap
+    Friend Shared Function GetEmpresas_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Empresas_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage50() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal008_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal008_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage51() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal008_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal008_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage52() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal009_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal009_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage53() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal009_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal009_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage54() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal010_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal010_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage55() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal010_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal010_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage56() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal011_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal011_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage57() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristal011_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristal011_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage58() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristalRepuesto_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristalRepuesto_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage59() As System.Drawing.Bitmap
+    Friend Shared Function GetEstadoCristalRepuesto_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("EstadoCristalRepuesto_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage60() As System.Drawing.Bitmap
+    Friend Shared Function GetExcel_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Excel_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage61() As System.Drawing.Bitmap
+    Friend Shared Function GetExcel_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Excel_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage62() As System.Drawing.Bitmap
+    Friend Shared Function GetFijo() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Fijo", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage63() As System.Drawing.Bitmap
+    Friend Shared Function GetGuardarCristal_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("GuardarCristal_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage64() As System.Drawing.Bitmap
+    Friend Shared Function GetGuardarCristal_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("GuardarCristal_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage65() As System.Drawing.Bitmap
+    Friend Shared Function GetLaminado_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Laminado_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage66() As System.Drawing.Bitmap
+    Friend Shared Function GetLaminado_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Laminado_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage67() As System.Drawing.Bitmap
+    Friend Shared Function GetLevantarOferta_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("LevantarOferta_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage68() As System.Drawing.Bitmap
+    Friend Shared Function GetLevantarOferta_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("LevantarOferta_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage69() As System.Drawing.Bitmap
+    Friend Shared Function GetListaMaterialCristales_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("ListaMaterialCristales_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage70() As System.Drawing.Bitmap
+    Friend Shared Function GetListaMaterialSeccion_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("ListaMaterialSeccion_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage71() As System.Drawing.Bitmap
+    Friend Shared Function GetListaMaterialSeccion_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("ListaMaterialSeccion_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage72() As System.Drawing.Bitmap
+    Friend Shared Function GetListaMaterialVidrio_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("ListaMaterialVidrio_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage73() As System.Drawing.Bitmap
+    Friend Shared Function GetListaMaterialVidrio_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("ListaMaterialVidrio_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage74() As System.Drawing.Bitmap
+    Friend Shared Function GetNuevo() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Nuevo", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage75() As System.Drawing.Bitmap
+    Friend Shared Function GetOfertas_16x16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Ofertas_16x16", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
     
-    Friend Shared Function GetImage76() As System.Drawing.Bitmap
+    Friend Shared Function GetOfertas_32x32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Ofertas_32x32", resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
