@@ -108,11 +108,11 @@ Public Class CLS_DashboardReal
 
                     Else
                         'No existe el dashboard.
-                        MessageBox.Show("No existe dashboard con identificador " & CType(DashboardId, String) & ".", "Generar dashboard: ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        MessageBox.Show("No existe dashboard con identificador " & DashboardId & ".", "Generar dashboard: ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                 Else
                     'No existe el dashboard.
-                    MessageBox.Show("No existe dashboard con identificador " & CType(DashboardId, String) & ".", "Generar dashboard: ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    MessageBox.Show("No existe dashboard con identificador " & DashboardId & ".", "Generar dashboard: ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Else
                 MessageBox.Show("No fue seleccionado finguna tarea válida por ejecutar.", "Generar dashboard: ", MessageBoxButtons.OK, MessageBoxIcon.Warning)

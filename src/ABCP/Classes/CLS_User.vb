@@ -9,7 +9,6 @@ Public Class CLS_User
     ''' </summary>
     Public Function Login(ByVal xUsr As CLS_USUARIO, ByVal OwnerForm As Form, Optional ByVal ChangeF9 As Boolean = False, Optional ByVal ConnF9 As LORVAVEX.PROCNASA.BusinessLayer.CLS_Config99 = Nothing, Optional ByVal ProjectName As String = "") As Boolean
 
-        Dim xU As CLS_USUARIO = Nothing
         Using ff As New xLogin(xUsr)
             ff.ConnF9 = ConnF9
             ff.ChangeProyectF9 = ChangeF9
@@ -19,7 +18,6 @@ Public Class CLS_User
                 If ff.bSalir Then
                     Return False
                 End If
-                xUsr = xU
                 Return True
             Catch ex As Exception
                 MessageBox.Show(x.a(-747879692) & ex.Message)
